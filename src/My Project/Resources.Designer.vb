@@ -1,0 +1,31 @@
+Namespace My.Resources
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(), _
+     Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If Object.ReferenceEquals(resourceMan, Nothing) Then
+                    resourceMan = New Global.System.Resources.ResourceManager("Sonnenuhr.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property sonnenuhren2_s11_horizont_46_54grad() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("sonnenuhren2_s11_horizont_46_54grad"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property sonnenuhren2_s13_vertikal_46_54() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("sonnenuhren2_s13_vertikal_46_54"), System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
