@@ -4,8 +4,8 @@ Public Class uhren3
         Me.Close()
         ' Close does not end this handler, so the next page is still created and shown after this
         ' one has closed.
-        Dim form2 As New Form1()
-        form2.Show()
+        Dim f As New Form1()
+        f.Show()
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
@@ -15,19 +15,19 @@ Public Class uhren3
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
         Me.Close()
-        Dim form2 As New uhren1()
-        form2.Show()
+        Dim f As New uhren1()
+        f.Show()
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         Me.Close()
-        Dim form2 As New breitengrad()
-        form2.Show()
+        Dim f As New breitengrad()
+        f.Show()
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
         Me.Close()
-        Dim form2 As New uhren2()
-        form2.Show()
+        Dim f As New uhren2()
+        f.Show()
     End Sub
 End Class
